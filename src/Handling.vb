@@ -5,6 +5,56 @@
 ''' </summary>
 Public Class Handling
 
+    ' The game's data file, under the folder the program is started from.
+    Private Const DataFile As String = "common\data\handling.dat"
+
+    Private Function Field(ByVal N As Integer) As TextBox
+        Return Me.Controls.Find("TextBox" & N, True)(0)
+    End Function
+
+    ''' <summary>
+    ''' The values of a line when it is the line of the vehicle in the Car ID box, else Nothing.
+    ''' </summary>
+    Private Function CarValues(ByVal Line As String) As String()
+        Dim Values() As String = Line.Split(New Char() {" "c, ControlChars.Tab}, StringSplitOptions.RemoveEmptyEntries)
+        If Values.Length = 37 AndAlso String.Compare(Values(0), TextBox37.Text, True) = 0 Then
+            Return Values
+        End If
+        Return Nothing
+    End Function
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        For Each Line As String In IO.File.ReadAllLines(DataFile)
+            Dim Values() As String = CarValues(Line)
+            If Values IsNot Nothing Then
+                For N As Integer = 1 To 36
+                    Field(N).Text = Values(N)
+                Next
+            End If
+        Next
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        TextBox37.Text = ""
+        For N As Integer = 1 To 36
+            Field(N).Text = ""
+        Next
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        Dim Lines() As String = IO.File.ReadAllLines(DataFile)
+        For I As Integer = 0 To Lines.Length - 1
+            Dim Values() As String = CarValues(Lines(I))
+            If Values IsNot Nothing Then
+                Lines(I) = Values(0)
+                For N As Integer = 1 To 36
+                    Lines(I) &= " " & Field(N).Text
+                Next
+            End If
+        Next
+        IO.File.WriteAllLines(DataFile, Lines)
+    End Sub
+
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Config.ShowDialog()
     End Sub
