@@ -63,4 +63,35 @@ Public Class HandlingTests
         Assert.Equal("1500.0", Forms.Handling.TextBox1.Text)
         Assert.Equal("std_car", Forms.Handling.TextBox36.Text)
     End Sub
+
+    <Theory>
+    <InlineData(True, "truck")>
+    <InlineData(False, "van")>
+    Public Sub AnimGroupEditorPutsTheAnswerAndCancelKeepsTheValue(ByVal Accept As Boolean, ByVal Expected As String)
+        NewForms()
+        Forms.Handling.Show()
+        Forms.Handling.TabControl1.SelectedTab = Forms.Handling.TabPage6
+        Forms.Handling.TextBox36.Text = "van"
+        Dim Answer As New Timer()
+        Answer.Interval = 300
+        AddHandler Answer.Tick, Sub()
+                                    Answer.Stop()
+                                    For Each Dialog As Form In Application.OpenForms
+                                        If Dialog IsNot Forms.Handling Then
+                                            If Accept Then
+                                                For Each Field As Control In Dialog.Controls
+                                                    If TypeOf Field Is TextBox Then Field.Text = "truck"
+                                                Next
+                                                CType(Dialog.AcceptButton, Button).PerformClick()
+                                            Else
+                                                CType(Dialog.CancelButton, Button).PerformClick()
+                                            End If
+                                            Exit For
+                                        End If
+                                    Next
+                                End Sub
+        Answer.Start()
+        Forms.Handling.Button4.PerformClick()
+        Assert.Equal(Expected, Forms.Handling.TextBox36.Text)
+    End Sub
 End Class
