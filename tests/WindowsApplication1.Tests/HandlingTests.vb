@@ -76,19 +76,16 @@ Public Class HandlingTests
         Answer.Interval = 300
         AddHandler Answer.Tick, Sub()
                                     Answer.Stop()
-                                    For Each Dialog As Form In Application.OpenForms
-                                        If Dialog IsNot Forms.Handling Then
-                                            If Accept Then
-                                                For Each Field As Control In Dialog.Controls
-                                                    If TypeOf Field Is TextBox Then Field.Text = "truck"
-                                                Next
-                                                CType(Dialog.AcceptButton, Button).PerformClick()
-                                            Else
-                                                CType(Dialog.CancelButton, Button).PerformClick()
-                                            End If
-                                            Exit For
-                                        End If
-                                    Next
+                                    ' The InputBox, opened after Forms.Handling.
+                                    Dim Dialog As Form = Application.OpenForms(Application.OpenForms.Count - 1)
+                                    If Accept Then
+                                        For Each Field As Control In Dialog.Controls
+                                            If TypeOf Field Is TextBox Then Field.Text = "truck"
+                                        Next
+                                        CType(Dialog.AcceptButton, Button).PerformClick()
+                                    Else
+                                        CType(Dialog.CancelButton, Button).PerformClick()
+                                    End If
                                 End Sub
         Answer.Start()
         Forms.Handling.Button4.PerformClick()
