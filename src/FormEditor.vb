@@ -1625,9 +1625,9 @@ Public Class FormEditor
     ''' <summary>
     ''' Apply writes the displayed eight-digit value back to the main editor. The form stays open
     ''' and the compose timers keep running. Until ModelAll has ticked after the load cycle, Model
-    ''' still holds its earlier text ("00000000" on first open), and that is the text written.
+    ''' still holds its earlier text ("00000000" on first open), so Apply writes nothing then.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Handling.TextBox34.Text = Model.Text
+        If ReadModel.Enabled = False Then Handling.TextBox34.Text = Model.Text
     End Sub
 End Class

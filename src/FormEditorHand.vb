@@ -1588,8 +1588,8 @@ Public Class FormEditorHand
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Model is only refreshed by ModelAll after the read phase; before that it still holds its
-        ' designer text "00000000", and that is what Apply would write to the main editor.
-        Handling.TextBox35.Text = Model.Text
+        ' designer text "00000000", so Apply leaves the main editor's value alone until then.
+        If ReadModel.Enabled = False Then Handling.TextBox35.Text = Model.Text
     End Sub
 
 End Class

@@ -14,10 +14,10 @@ Public Class EditorTests
     End Function
 
     ''' <summary>
-    ''' Opens the editor from its Editor button on the main window and waits out the ten read
-    ''' ticks and a few compose ticks.
+    ''' Opens the editor from its Editor button on the main window and by default waits out the
+    ''' ten read ticks and a few compose ticks.
     ''' </summary>
-    Private Shared Sub Open(ByVal Hand As Boolean, ByVal Value As String)
+    Private Shared Sub Open(ByVal Hand As Boolean, ByVal Value As String, Optional ByVal Wait As Integer = 1600)
         Forms.Handling.Show()
         Forms.Handling.TabControl1.SelectedTab = Forms.Handling.TabPage6
         Flags(Hand).Text = Value
@@ -26,7 +26,15 @@ Public Class EditorTests
         Else
             Forms.Handling.Button6.PerformClick()
         End If
-        Pump(1600)
+        Pump(Wait)
+    End Sub
+
+    Private Shared Sub Apply(ByVal Hand As Boolean)
+        If Hand Then
+            Forms.FormEditorHand.Button1.PerformClick()
+        Else
+            Forms.FormEditor.Button1.PerformClick()
+        End If
     End Sub
 
     <Theory>
@@ -44,12 +52,20 @@ Public Class EditorTests
         Assert.True(Box(Hand, "C4H").Checked)
         Box(Hand, "C2E").Checked = True
         Pump(400)
-        If Hand Then
-            Forms.FormEditorHand.Button1.PerformClick()
-        Else
-            Forms.FormEditor.Button1.PerformClick()
-        End If
+        Apply(Hand)
         Assert.Equal("8002C0A1", Flags(Hand).Text)
+    End Sub
+
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub ApplyDuringTheReadPhaseKeepsTheValue(ByVal Hand As Boolean)
+        NewForms()
+        Open(Hand, "10200000", 300)
+        Apply(Hand)
+        Assert.Equal("10200000", Flags(Hand).Text)
+        Pump(1300)
+        Assert.True(Box(Hand, "C1H").Checked)
     End Sub
 
     <Theory>
