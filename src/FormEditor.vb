@@ -14,81 +14,81 @@ Public Class FormEditor
     ''' digits while they are being loaded.
     ''' </summary>
     Private Sub Model1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Model1.Tick
-        Dim A1 As Double
-        Dim A2 As Double
-        Dim A3 As Double
-        Dim A4 As Double
-        Dim A99 As Double
+        Dim Weight1 As Double
+        Dim Weight2 As Double
+        Dim Weight4 As Double
+        Dim Weight8 As Double
+        Dim Sum As Double
         If C1A.Checked = True Then
-            A1 = 1
+            Weight1 = 1
         Else
-            A1 = 0
+            Weight1 = 0
         End If
         If C2A.Checked = True Then
-            A2 = 2
+            Weight2 = 2
         Else
-            A2 = 0
+            Weight2 = 0
         End If
         If C3A.Checked = True Then
-            A3 = 4
+            Weight4 = 4
         Else
-            A3 = 0
+            Weight4 = 0
         End If
         If C4A.Checked = True Then
-            A4 = 8
+            Weight8 = 8
         Else
-            A4 = 0
+            Weight8 = 0
         End If
         ' The sum is always a whole number from 0 to 15, held exactly in a Double, so exactly one
         ' of the sixteen tests below matches. Letters are written in uppercase, which is the form
         ' ReadModel_Tick compares against.
-        A99 = A1 + A2 + A3 + A4
-        If A99 = 0 Then
+        Sum = Weight1 + Weight2 + Weight4 + Weight8
+        If Sum = 0 Then
             M1.Text = "0"
         End If
-        If A99 = 1 Then
+        If Sum = 1 Then
             M1.Text = "1"
         End If
-        If A99 = 2 Then
+        If Sum = 2 Then
             M1.Text = "2"
         End If
-        If A99 = 3 Then
+        If Sum = 3 Then
             M1.Text = "3"
         End If
-        If A99 = 4 Then
+        If Sum = 4 Then
             M1.Text = "4"
         End If
-        If A99 = 5 Then
+        If Sum = 5 Then
             M1.Text = "5"
         End If
-        If A99 = 6 Then
+        If Sum = 6 Then
             M1.Text = "6"
         End If
-        If A99 = 7 Then
+        If Sum = 7 Then
             M1.Text = "7"
         End If
-        If A99 = 8 Then
+        If Sum = 8 Then
             M1.Text = "8"
         End If
-        If A99 = 9 Then
+        If Sum = 9 Then
             M1.Text = "9"
         End If
-        If A99 = 10 Then
+        If Sum = 10 Then
             M1.Text = "A"
         End If
-        If A99 = 11 Then
+        If Sum = 11 Then
             M1.Text = "B"
         End If
-        If A99 = 12 Then
+        If Sum = 12 Then
             M1.Text = "C"
         End If
-        If A99 = 13 Then
+        If Sum = 13 Then
             M1.Text = "D"
         End If
-        If A99 = 14 Then
+        If Sum = 14 Then
             M1.Text = "E"
         End If
-        If A99 = 15 Then
+        If Sum = 15 Then
             M1.Text = "F"
         End If
     End Sub
@@ -125,78 +125,78 @@ Public Class FormEditor
     ''' Same as Model1_Tick for column B, giving digit M2 with weights 1, 2, 4, 8 from C1B..C4B.
     ''' </summary>
     Private Sub Model2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Model2.Tick
-        Dim A1 As Double
-        Dim A2 As Double
-        Dim A3 As Double
-        Dim A4 As Double
-        Dim A99 As Double
+        Dim Weight1 As Double
+        Dim Weight2 As Double
+        Dim Weight4 As Double
+        Dim Weight8 As Double
+        Dim Sum As Double
         If C1B.Checked = True Then
-            A1 = 1
+            Weight1 = 1
         Else
-            A1 = 0
+            Weight1 = 0
         End If
         If C2B.Checked = True Then
-            A2 = 2
+            Weight2 = 2
         Else
-            A2 = 0
+            Weight2 = 0
         End If
         If C3B.Checked = True Then
-            A3 = 4
+            Weight4 = 4
         Else
-            A3 = 0
+            Weight4 = 0
         End If
         If C4B.Checked = True Then
-            A4 = 8
+            Weight8 = 8
         Else
-            A4 = 0
+            Weight8 = 0
         End If
-        A99 = A1 + A2 + A3 + A4
-        If A99 = 0 Then
+        Sum = Weight1 + Weight2 + Weight4 + Weight8
+        If Sum = 0 Then
             M2.Text = "0"
         End If
-        If A99 = 1 Then
+        If Sum = 1 Then
             M2.Text = "1"
         End If
-        If A99 = 2 Then
+        If Sum = 2 Then
             M2.Text = "2"
         End If
-        If A99 = 3 Then
+        If Sum = 3 Then
             M2.Text = "3"
         End If
-        If A99 = 4 Then
+        If Sum = 4 Then
             M2.Text = "4"
         End If
-        If A99 = 5 Then
+        If Sum = 5 Then
             M2.Text = "5"
         End If
-        If A99 = 6 Then
+        If Sum = 6 Then
             M2.Text = "6"
         End If
-        If A99 = 7 Then
+        If Sum = 7 Then
             M2.Text = "7"
         End If
-        If A99 = 8 Then
+        If Sum = 8 Then
             M2.Text = "8"
         End If
-        If A99 = 9 Then
+        If Sum = 9 Then
             M2.Text = "9"
         End If
-        If A99 = 10 Then
+        If Sum = 10 Then
             M2.Text = "A"
         End If
-        If A99 = 11 Then
+        If Sum = 11 Then
             M2.Text = "B"
         End If
-        If A99 = 12 Then
+        If Sum = 12 Then
             M2.Text = "C"
         End If
-        If A99 = 13 Then
+        If Sum = 13 Then
             M2.Text = "D"
         End If
-        If A99 = 14 Then
+        If Sum = 14 Then
             M2.Text = "E"
         End If
-        If A99 = 15 Then
+        If Sum = 15 Then
             M2.Text = "F"
         End If
     End Sub
@@ -205,80 +205,80 @@ Public Class FormEditor
     ''' Same as Model1_Tick for column C, giving digit M3.
     ''' </summary>
     Private Sub Model3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Model3.Tick
-        Dim A1 As Double
-        Dim A2 As Double
-        Dim A3 As Double
-        Dim A4 As Double
-        Dim A99 As Double
+        Dim Weight1 As Double
+        Dim Weight2 As Double
+        Dim Weight4 As Double
+        Dim Weight8 As Double
+        Dim Sum As Double
         If C1C.Checked = True Then
-            A1 = 1
+            Weight1 = 1
         Else
-            A1 = 0
+            Weight1 = 0
         End If
         If C2C.Checked = True Then
-            A2 = 2
+            Weight2 = 2
         Else
-            A2 = 0
+            Weight2 = 0
         End If
         If C3C.Checked = True Then
-            A3 = 4
+            Weight4 = 4
         Else
-            A3 = 0
+            Weight4 = 0
         End If
         ' C4C can't be clicked, so the 8 weight here only reflects whatever ReadModel_Tick loaded
         ' into it.
         If C4C.Checked = True Then
-            A4 = 8
+            Weight8 = 8
         Else
-            A4 = 0
+            Weight8 = 0
         End If
-        A99 = A1 + A2 + A3 + A4
-        If A99 = 0 Then
+        Sum = Weight1 + Weight2 + Weight4 + Weight8
+        If Sum = 0 Then
             M3.Text = "0"
         End If
-        If A99 = 1 Then
+        If Sum = 1 Then
             M3.Text = "1"
         End If
-        If A99 = 2 Then
+        If Sum = 2 Then
             M3.Text = "2"
         End If
-        If A99 = 3 Then
+        If Sum = 3 Then
             M3.Text = "3"
         End If
-        If A99 = 4 Then
+        If Sum = 4 Then
             M3.Text = "4"
         End If
-        If A99 = 5 Then
+        If Sum = 5 Then
             M3.Text = "5"
         End If
-        If A99 = 6 Then
+        If Sum = 6 Then
             M3.Text = "6"
         End If
-        If A99 = 7 Then
+        If Sum = 7 Then
             M3.Text = "7"
         End If
-        If A99 = 8 Then
+        If Sum = 8 Then
             M3.Text = "8"
         End If
-        If A99 = 9 Then
+        If Sum = 9 Then
             M3.Text = "9"
         End If
-        If A99 = 10 Then
+        If Sum = 10 Then
             M3.Text = "A"
         End If
-        If A99 = 11 Then
+        If Sum = 11 Then
             M3.Text = "B"
         End If
-        If A99 = 12 Then
+        If Sum = 12 Then
             M3.Text = "C"
         End If
-        If A99 = 13 Then
+        If Sum = 13 Then
             M3.Text = "D"
         End If
-        If A99 = 14 Then
+        If Sum = 14 Then
             M3.Text = "E"
         End If
-        If A99 = 15 Then
+        If Sum = 15 Then
             M3.Text = "F"
         End If
     End Sub
@@ -287,78 +287,78 @@ Public Class FormEditor
     ''' Same as Model1_Tick for column D, giving digit M4.
     ''' </summary>
     Private Sub Model4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Model4.Tick
-        Dim A1 As Double
-        Dim A2 As Double
-        Dim A3 As Double
-        Dim A4 As Double
-        Dim A99 As Double
+        Dim Weight1 As Double
+        Dim Weight2 As Double
+        Dim Weight4 As Double
+        Dim Weight8 As Double
+        Dim Sum As Double
         If C1D.Checked = True Then
-            A1 = 1
+            Weight1 = 1
         Else
-            A1 = 0
+            Weight1 = 0
         End If
         If C2D.Checked = True Then
-            A2 = 2
+            Weight2 = 2
         Else
-            A2 = 0
+            Weight2 = 0
         End If
         If C3D.Checked = True Then
-            A3 = 4
+            Weight4 = 4
         Else
-            A3 = 0
+            Weight4 = 0
         End If
         If C4D.Checked = True Then
-            A4 = 8
+            Weight8 = 8
         Else
-            A4 = 0
+            Weight8 = 0
         End If
-        A99 = A1 + A2 + A3 + A4
-        If A99 = 0 Then
+        Sum = Weight1 + Weight2 + Weight4 + Weight8
+        If Sum = 0 Then
             M4.Text = "0"
         End If
-        If A99 = 1 Then
+        If Sum = 1 Then
             M4.Text = "1"
         End If
-        If A99 = 2 Then
+        If Sum = 2 Then
             M4.Text = "2"
         End If
-        If A99 = 3 Then
+        If Sum = 3 Then
             M4.Text = "3"
         End If
-        If A99 = 4 Then
+        If Sum = 4 Then
             M4.Text = "4"
         End If
-        If A99 = 5 Then
+        If Sum = 5 Then
             M4.Text = "5"
         End If
-        If A99 = 6 Then
+        If Sum = 6 Then
             M4.Text = "6"
         End If
-        If A99 = 7 Then
+        If Sum = 7 Then
             M4.Text = "7"
         End If
-        If A99 = 8 Then
+        If Sum = 8 Then
             M4.Text = "8"
         End If
-        If A99 = 9 Then
+        If Sum = 9 Then
             M4.Text = "9"
         End If
-        If A99 = 10 Then
+        If Sum = 10 Then
             M4.Text = "A"
         End If
-        If A99 = 11 Then
+        If Sum = 11 Then
             M4.Text = "B"
         End If
-        If A99 = 12 Then
+        If Sum = 12 Then
             M4.Text = "C"
         End If
-        If A99 = 13 Then
+        If Sum = 13 Then
             M4.Text = "D"
         End If
-        If A99 = 14 Then
+        If Sum = 14 Then
             M4.Text = "E"
         End If
-        If A99 = 15 Then
+        If Sum = 15 Then
             M4.Text = "F"
         End If
     End Sub
@@ -367,78 +367,78 @@ Public Class FormEditor
     ''' Same as Model1_Tick for column E, giving digit M5.
     ''' </summary>
     Private Sub Model5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Model5.Tick
-        Dim A1 As Double
-        Dim A2 As Double
-        Dim A3 As Double
-        Dim A4 As Double
-        Dim A99 As Double
+        Dim Weight1 As Double
+        Dim Weight2 As Double
+        Dim Weight4 As Double
+        Dim Weight8 As Double
+        Dim Sum As Double
         If C1E.Checked = True Then
-            A1 = 1
+            Weight1 = 1
         Else
-            A1 = 0
+            Weight1 = 0
         End If
         If C2E.Checked = True Then
-            A2 = 2
+            Weight2 = 2
         Else
-            A2 = 0
+            Weight2 = 0
         End If
         If C3E.Checked = True Then
-            A3 = 4
+            Weight4 = 4
         Else
-            A3 = 0
+            Weight4 = 0
         End If
         If C4E.Checked = True Then
-            A4 = 8
+            Weight8 = 8
         Else
-            A4 = 0
+            Weight8 = 0
         End If
-        A99 = A1 + A2 + A3 + A4
-        If A99 = 0 Then
+        Sum = Weight1 + Weight2 + Weight4 + Weight8
+        If Sum = 0 Then
             M5.Text = "0"
         End If
-        If A99 = 1 Then
+        If Sum = 1 Then
             M5.Text = "1"
         End If
-        If A99 = 2 Then
+        If Sum = 2 Then
             M5.Text = "2"
         End If
-        If A99 = 3 Then
+        If Sum = 3 Then
             M5.Text = "3"
         End If
-        If A99 = 4 Then
+        If Sum = 4 Then
             M5.Text = "4"
         End If
-        If A99 = 5 Then
+        If Sum = 5 Then
             M5.Text = "5"
         End If
-        If A99 = 6 Then
+        If Sum = 6 Then
             M5.Text = "6"
         End If
-        If A99 = 7 Then
+        If Sum = 7 Then
             M5.Text = "7"
         End If
-        If A99 = 8 Then
+        If Sum = 8 Then
             M5.Text = "8"
         End If
-        If A99 = 9 Then
+        If Sum = 9 Then
             M5.Text = "9"
         End If
-        If A99 = 10 Then
+        If Sum = 10 Then
             M5.Text = "A"
         End If
-        If A99 = 11 Then
+        If Sum = 11 Then
             M5.Text = "B"
         End If
-        If A99 = 12 Then
+        If Sum = 12 Then
             M5.Text = "C"
         End If
-        If A99 = 13 Then
+        If Sum = 13 Then
             M5.Text = "D"
         End If
-        If A99 = 14 Then
+        If Sum = 14 Then
             M5.Text = "E"
         End If
-        If A99 = 15 Then
+        If Sum = 15 Then
             M5.Text = "F"
         End If
     End Sub
@@ -447,78 +447,78 @@ Public Class FormEditor
     ''' Same as Model1_Tick for column F, giving digit M6.
     ''' </summary>
     Private Sub Model6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Model6.Tick
-        Dim A1 As Double
-        Dim A2 As Double
-        Dim A3 As Double
-        Dim A4 As Double
-        Dim A99 As Double
+        Dim Weight1 As Double
+        Dim Weight2 As Double
+        Dim Weight4 As Double
+        Dim Weight8 As Double
+        Dim Sum As Double
         If C1F.Checked = True Then
-            A1 = 1
+            Weight1 = 1
         Else
-            A1 = 0
+            Weight1 = 0
         End If
         If C2F.Checked = True Then
-            A2 = 2
+            Weight2 = 2
         Else
-            A2 = 0
+            Weight2 = 0
         End If
         If C3F.Checked = True Then
-            A3 = 4
+            Weight4 = 4
         Else
-            A3 = 0
+            Weight4 = 0
         End If
         If C4F.Checked = True Then
-            A4 = 8
+            Weight8 = 8
         Else
-            A4 = 0
+            Weight8 = 0
         End If
-        A99 = A1 + A2 + A3 + A4
-        If A99 = 0 Then
+        Sum = Weight1 + Weight2 + Weight4 + Weight8
+        If Sum = 0 Then
             M6.Text = "0"
         End If
-        If A99 = 1 Then
+        If Sum = 1 Then
             M6.Text = "1"
         End If
-        If A99 = 2 Then
+        If Sum = 2 Then
             M6.Text = "2"
         End If
-        If A99 = 3 Then
+        If Sum = 3 Then
             M6.Text = "3"
         End If
-        If A99 = 4 Then
+        If Sum = 4 Then
             M6.Text = "4"
         End If
-        If A99 = 5 Then
+        If Sum = 5 Then
             M6.Text = "5"
         End If
-        If A99 = 6 Then
+        If Sum = 6 Then
             M6.Text = "6"
         End If
-        If A99 = 7 Then
+        If Sum = 7 Then
             M6.Text = "7"
         End If
-        If A99 = 8 Then
+        If Sum = 8 Then
             M6.Text = "8"
         End If
-        If A99 = 9 Then
+        If Sum = 9 Then
             M6.Text = "9"
         End If
-        If A99 = 10 Then
+        If Sum = 10 Then
             M6.Text = "A"
         End If
-        If A99 = 11 Then
+        If Sum = 11 Then
             M6.Text = "B"
         End If
-        If A99 = 12 Then
+        If Sum = 12 Then
             M6.Text = "C"
         End If
-        If A99 = 13 Then
+        If Sum = 13 Then
             M6.Text = "D"
         End If
-        If A99 = 14 Then
+        If Sum = 14 Then
             M6.Text = "E"
         End If
-        If A99 = 15 Then
+        If Sum = 15 Then
             M6.Text = "F"
         End If
     End Sub
@@ -527,78 +527,78 @@ Public Class FormEditor
     ''' Same as Model1_Tick for column G, giving digit M7.
     ''' </summary>
     Private Sub Model7_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Model7.Tick
-        Dim A1 As Double
-        Dim A2 As Double
-        Dim A3 As Double
-        Dim A4 As Double
-        Dim A99 As Double
+        Dim Weight1 As Double
+        Dim Weight2 As Double
+        Dim Weight4 As Double
+        Dim Weight8 As Double
+        Dim Sum As Double
         If C1G.Checked = True Then
-            A1 = 1
+            Weight1 = 1
         Else
-            A1 = 0
+            Weight1 = 0
         End If
         If C2G.Checked = True Then
-            A2 = 2
+            Weight2 = 2
         Else
-            A2 = 0
+            Weight2 = 0
         End If
         If C3G.Checked = True Then
-            A3 = 4
+            Weight4 = 4
         Else
-            A3 = 0
+            Weight4 = 0
         End If
         If C4G.Checked = True Then
-            A4 = 8
+            Weight8 = 8
         Else
-            A4 = 0
+            Weight8 = 0
         End If
-        A99 = A1 + A2 + A3 + A4
-        If A99 = 0 Then
+        Sum = Weight1 + Weight2 + Weight4 + Weight8
+        If Sum = 0 Then
             M7.Text = "0"
         End If
-        If A99 = 1 Then
+        If Sum = 1 Then
             M7.Text = "1"
         End If
-        If A99 = 2 Then
+        If Sum = 2 Then
             M7.Text = "2"
         End If
-        If A99 = 3 Then
+        If Sum = 3 Then
             M7.Text = "3"
         End If
-        If A99 = 4 Then
+        If Sum = 4 Then
             M7.Text = "4"
         End If
-        If A99 = 5 Then
+        If Sum = 5 Then
             M7.Text = "5"
         End If
-        If A99 = 6 Then
+        If Sum = 6 Then
             M7.Text = "6"
         End If
-        If A99 = 7 Then
+        If Sum = 7 Then
             M7.Text = "7"
         End If
-        If A99 = 8 Then
+        If Sum = 8 Then
             M7.Text = "8"
         End If
-        If A99 = 9 Then
+        If Sum = 9 Then
             M7.Text = "9"
         End If
-        If A99 = 10 Then
+        If Sum = 10 Then
             M7.Text = "A"
         End If
-        If A99 = 11 Then
+        If Sum = 11 Then
             M7.Text = "B"
         End If
-        If A99 = 12 Then
+        If Sum = 12 Then
             M7.Text = "C"
         End If
-        If A99 = 13 Then
+        If Sum = 13 Then
             M7.Text = "D"
         End If
-        If A99 = 14 Then
+        If Sum = 14 Then
             M7.Text = "E"
         End If
-        If A99 = 15 Then
+        If Sum = 15 Then
             M7.Text = "F"
         End If
     End Sub
@@ -607,78 +607,78 @@ Public Class FormEditor
     ''' Same as Model1_Tick for column H, giving M8, the highest digit.
     ''' </summary>
     Private Sub Model8_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Model8.Tick
-        Dim A1 As Double
-        Dim A2 As Double
-        Dim A3 As Double
-        Dim A4 As Double
-        Dim A99 As Double
+        Dim Weight1 As Double
+        Dim Weight2 As Double
+        Dim Weight4 As Double
+        Dim Weight8 As Double
+        Dim Sum As Double
         If C1H.Checked = True Then
-            A1 = 1
+            Weight1 = 1
         Else
-            A1 = 0
+            Weight1 = 0
         End If
         If C2H.Checked = True Then
-            A2 = 2
+            Weight2 = 2
         Else
-            A2 = 0
+            Weight2 = 0
         End If
         If C3H.Checked = True Then
-            A3 = 4
+            Weight4 = 4
         Else
-            A3 = 0
+            Weight4 = 0
         End If
         If C4H.Checked = True Then
-            A4 = 8
+            Weight8 = 8
         Else
-            A4 = 0
+            Weight8 = 0
         End If
-        A99 = A1 + A2 + A3 + A4
-        If A99 = 0 Then
+        Sum = Weight1 + Weight2 + Weight4 + Weight8
+        If Sum = 0 Then
             M8.Text = "0"
         End If
-        If A99 = 1 Then
+        If Sum = 1 Then
             M8.Text = "1"
         End If
-        If A99 = 2 Then
+        If Sum = 2 Then
             M8.Text = "2"
         End If
-        If A99 = 3 Then
+        If Sum = 3 Then
             M8.Text = "3"
         End If
-        If A99 = 4 Then
+        If Sum = 4 Then
             M8.Text = "4"
         End If
-        If A99 = 5 Then
+        If Sum = 5 Then
             M8.Text = "5"
         End If
-        If A99 = 6 Then
+        If Sum = 6 Then
             M8.Text = "6"
         End If
-        If A99 = 7 Then
+        If Sum = 7 Then
             M8.Text = "7"
         End If
-        If A99 = 8 Then
+        If Sum = 8 Then
             M8.Text = "8"
         End If
-        If A99 = 9 Then
+        If Sum = 9 Then
             M8.Text = "9"
         End If
-        If A99 = 10 Then
+        If Sum = 10 Then
             M8.Text = "A"
         End If
-        If A99 = 11 Then
+        If Sum = 11 Then
             M8.Text = "B"
         End If
-        If A99 = 12 Then
+        If Sum = 12 Then
             M8.Text = "C"
         End If
-        If A99 = 13 Then
+        If Sum = 13 Then
             M8.Text = "D"
         End If
-        If A99 = 14 Then
+        If Sum = 14 Then
             M8.Text = "E"
         End If
-        If A99 = 15 Then
+        If Sum = 15 Then
             M8.Text = "F"
         End If
     End Sub

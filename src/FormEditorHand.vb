@@ -14,31 +14,31 @@ Public Class FormEditorHand
     ''' </summary>
     Private Sub Model1_Tick(sender As Object, e As EventArgs) Handles Model1.Tick
         ' A Double holds 0 to 15 exactly, so the equality tests below are exact.
-        Dim text1, text2, text3, text4 As Double
+        Dim Weight1, Weight2, Weight4, Weight8 As Double
         If C1A.Checked = True Then
-            text1 = 1
+            Weight1 = 1
         Else
-            text1 = 0
+            Weight1 = 0
         End If
         If C2A.Checked = True Then
-            text2 = 2
+            Weight2 = 2
         Else
-            text2 = 0
+            Weight2 = 0
         End If
         If C3A.Checked = True Then
-            text3 = 4
+            Weight4 = 4
         Else
-            text3 = 0
+            Weight4 = 0
         End If
         If C4A.Checked = True Then
-            text4 = 8
+            Weight8 = 8
         Else
-            text4 = 0
+            Weight8 = 0
         End If
         Dim sum As Double
         ' The four weights are distinct powers of two, so the sum is always a whole number from 0
         ' to 15.
-        sum = text1 + text2 + text3 + text4
+        sum = Weight1 + Weight2 + Weight4 + Weight8
 
         ' Exactly one branch matches. Digits above 9 are uppercase A to F, the only form the read
         ' phase decodes, so a value written here reads back the same.
@@ -121,29 +121,29 @@ Public Class FormEditorHand
     ''' Same rule as Model1_Tick for row B into M2, e.g. C4B alone gives 8.
     ''' </summary>
     Private Sub Model2_Tick(sender As Object, e As EventArgs) Handles Model2.Tick
-        Dim text1, text2, text3, text4 As Double
+        Dim Weight1, Weight2, Weight4, Weight8 As Double
         If C1B.Checked = True Then
-            text1 = 1
+            Weight1 = 1
         Else
-            text1 = 0
+            Weight1 = 0
         End If
         If C2B.Checked = True Then
-            text2 = 2
+            Weight2 = 2
         Else
-            text2 = 0
+            Weight2 = 0
         End If
         If C3B.Checked = True Then
-            text3 = 4
+            Weight4 = 4
         Else
-            text3 = 0
+            Weight4 = 0
         End If
         If C4B.Checked = True Then
-            text4 = 8
+            Weight8 = 8
         Else
-            text4 = 0
+            Weight8 = 0
         End If
         Dim sum As Double
-        sum = text1 + text2 + text3 + text4
+        sum = Weight1 + Weight2 + Weight4 + Weight8
 
         If sum = 0 Then
             M2.Text = "0"
@@ -199,29 +199,29 @@ Public Class FormEditorHand
     ''' Same rule for row C into M3.
     ''' </summary>
     Private Sub Model3_Tick(sender As Object, e As EventArgs) Handles Model3.Tick
-        Dim text1, text2, text3, text4 As Double
+        Dim Weight1, Weight2, Weight4, Weight8 As Double
         If C1C.Checked = True Then
-            text1 = 1
+            Weight1 = 1
         Else
-            text1 = 0
+            Weight1 = 0
         End If
         If C2C.Checked = True Then
-            text2 = 2
+            Weight2 = 2
         Else
-            text2 = 0
+            Weight2 = 0
         End If
         If C3C.Checked = True Then
-            text3 = 4
+            Weight4 = 4
         Else
-            text3 = 0
+            Weight4 = 0
         End If
         If C4C.Checked = True Then
-            text4 = 8
+            Weight8 = 8
         Else
-            text4 = 0
+            Weight8 = 0
         End If
         Dim sum As Double
-        sum = text1 + text2 + text3 + text4
+        sum = Weight1 + Weight2 + Weight4 + Weight8
 
         If sum = 0 Then
             M3.Text = "0"
@@ -277,29 +277,29 @@ Public Class FormEditorHand
     ''' Same rule for row D into M4.
     ''' </summary>
     Private Sub Model4_Tick(sender As Object, e As EventArgs) Handles Model4.Tick
-        Dim text1, text2, text3, text4 As Double
+        Dim Weight1, Weight2, Weight4, Weight8 As Double
         If C1D.Checked = True Then
-            text1 = 1
+            Weight1 = 1
         Else
-            text1 = 0
+            Weight1 = 0
         End If
         If C2D.Checked = True Then
-            text2 = 2
+            Weight2 = 2
         Else
-            text2 = 0
+            Weight2 = 0
         End If
         If C3D.Checked = True Then
-            text3 = 4
+            Weight4 = 4
         Else
-            text3 = 0
+            Weight4 = 0
         End If
         If C4D.Checked = True Then
-            text4 = 8
+            Weight8 = 8
         Else
-            text4 = 0
+            Weight8 = 0
         End If
         Dim sum As Double
-        sum = text1 + text2 + text3 + text4
+        sum = Weight1 + Weight2 + Weight4 + Weight8
 
         If sum = 0 Then
             M4.Text = "0"
@@ -355,29 +355,29 @@ Public Class FormEditorHand
     ''' Same rule for row E into M5.
     ''' </summary>
     Private Sub Model5_Tick(sender As Object, e As EventArgs) Handles Model5.Tick
-        Dim text1, text2, text3, text4 As Double
+        Dim Weight1, Weight2, Weight4, Weight8 As Double
         If C1E.Checked = True Then
-            text1 = 1
+            Weight1 = 1
         Else
-            text1 = 0
+            Weight1 = 0
         End If
         If C2E.Checked = True Then
-            text2 = 2
+            Weight2 = 2
         Else
-            text2 = 0
+            Weight2 = 0
         End If
         If C3E.Checked = True Then
-            text3 = 4
+            Weight4 = 4
         Else
-            text3 = 0
+            Weight4 = 0
         End If
         If C4E.Checked = True Then
-            text4 = 8
+            Weight8 = 8
         Else
-            text4 = 0
+            Weight8 = 0
         End If
         Dim sum As Double
-        sum = text1 + text2 + text3 + text4
+        sum = Weight1 + Weight2 + Weight4 + Weight8
 
         If sum = 0 Then
             M5.Text = "0"
@@ -433,29 +433,29 @@ Public Class FormEditorHand
     ''' Same rule for row F into M6.
     ''' </summary>
     Private Sub Model6_Tick(sender As Object, e As EventArgs) Handles Model6.Tick
-        Dim text1, text2, text3, text4 As Double
+        Dim Weight1, Weight2, Weight4, Weight8 As Double
         If C1F.Checked = True Then
-            text1 = 1
+            Weight1 = 1
         Else
-            text1 = 0
+            Weight1 = 0
         End If
         If C2F.Checked = True Then
-            text2 = 2
+            Weight2 = 2
         Else
-            text2 = 0
+            Weight2 = 0
         End If
         If C3F.Checked = True Then
-            text3 = 4
+            Weight4 = 4
         Else
-            text3 = 0
+            Weight4 = 0
         End If
         If C4F.Checked = True Then
-            text4 = 8
+            Weight8 = 8
         Else
-            text4 = 0
+            Weight8 = 0
         End If
         Dim sum As Double
-        sum = text1 + text2 + text3 + text4
+        sum = Weight1 + Weight2 + Weight4 + Weight8
 
         If sum = 0 Then
             M6.Text = "0"
@@ -512,29 +512,29 @@ Public Class FormEditorHand
     ''' the read phase and this handler carries it through as read.
     ''' </summary>
     Private Sub Model7_Tick(sender As Object, e As EventArgs) Handles Model7.Tick
-        Dim text1, text2, text3, text4 As Double
+        Dim Weight1, Weight2, Weight4, Weight8 As Double
         If C1G.Checked = True Then
-            text1 = 1
+            Weight1 = 1
         Else
-            text1 = 0
+            Weight1 = 0
         End If
         If C2G.Checked = True Then
-            text2 = 2
+            Weight2 = 2
         Else
-            text2 = 0
+            Weight2 = 0
         End If
         If C3G.Checked = True Then
-            text3 = 4
+            Weight4 = 4
         Else
-            text3 = 0
+            Weight4 = 0
         End If
         If C4G.Checked = True Then
-            text4 = 8
+            Weight8 = 8
         Else
-            text4 = 0
+            Weight8 = 0
         End If
         Dim sum As Double
-        sum = text1 + text2 + text3 + text4
+        sum = Weight1 + Weight2 + Weight4 + Weight8
 
         If sum = 0 Then
             M7.Text = "0"
@@ -591,29 +591,29 @@ Public Class FormEditorHand
     ''' bits only ever keep what the read phase set.
     ''' </summary>
     Private Sub Model8_Tick(sender As Object, e As EventArgs) Handles Model8.Tick
-        Dim text1, text2, text3, text4 As Double
+        Dim Weight1, Weight2, Weight4, Weight8 As Double
         If C1H.Checked = True Then
-            text1 = 1
+            Weight1 = 1
         Else
-            text1 = 0
+            Weight1 = 0
         End If
         If C2H.Checked = True Then
-            text2 = 2
+            Weight2 = 2
         Else
-            text2 = 0
+            Weight2 = 0
         End If
         If C3H.Checked = True Then
-            text3 = 4
+            Weight4 = 4
         Else
-            text3 = 0
+            Weight4 = 0
         End If
         If C4H.Checked = True Then
-            text4 = 8
+            Weight8 = 8
         Else
-            text4 = 0
+            Weight8 = 0
         End If
         Dim sum As Double
-        sum = text1 + text2 + text3 + text4
+        sum = Weight1 + Weight2 + Weight4 + Weight8
 
         If sum = 0 Then
             M8.Text = "0"
