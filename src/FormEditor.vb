@@ -705,7 +705,6 @@ Public Class FormEditor
         ' load cycle is picked up by the later ticks.
         ModelOLD.Text = Handling.TextBox34.Text
 
-        Dim ABCDEFG As String
         Dim A As String
         Dim B As String
         Dim C As String
@@ -714,8 +713,6 @@ Public Class FormEditor
         Dim F As String
         Dim G As String
         Dim H As String
-
-        ABCDEFG = ModelOLD.Text
 
         ' The digits are captured before this tick rewrites M1..M8, so the checkboxes below follow
         ' the digits from the previous tick. On the first tick after load, the M boxes still hold
@@ -747,7 +744,7 @@ Public Class FormEditor
             M4.Text = "0"
             M3.Text = "0"
             M2.Text = "0"
-            M1.Text = ABCDEFG.Substring(0, 1)
+            M1.Text = ModelOLD.Text.Substring(0, 1)
         End If
         If Label1.Text = "2" Then
             M8.Text = "0"
@@ -756,8 +753,8 @@ Public Class FormEditor
             M5.Text = "0"
             M4.Text = "0"
             M3.Text = "0"
-            M2.Text = ABCDEFG.Substring(0, 1)
-            M1.Text = ABCDEFG.Substring(1, 1)
+            M2.Text = ModelOLD.Text.Substring(0, 1)
+            M1.Text = ModelOLD.Text.Substring(1, 1)
         End If
         If Label1.Text = "3" Then
             M8.Text = "0"
@@ -765,61 +762,61 @@ Public Class FormEditor
             M6.Text = "0"
             M5.Text = "0"
             M4.Text = "0"
-            M3.Text = ABCDEFG.Substring(0, 1)
-            M2.Text = ABCDEFG.Substring(1, 1)
-            M1.Text = ABCDEFG.Substring(2, 1)
+            M3.Text = ModelOLD.Text.Substring(0, 1)
+            M2.Text = ModelOLD.Text.Substring(1, 1)
+            M1.Text = ModelOLD.Text.Substring(2, 1)
         End If
         If Label1.Text = "4" Then
             M8.Text = "0"
             M7.Text = "0"
             M6.Text = "0"
             M5.Text = "0"
-            M4.Text = ABCDEFG.Substring(0, 1)
-            M3.Text = ABCDEFG.Substring(1, 1)
-            M2.Text = ABCDEFG.Substring(2, 1)
-            M1.Text = ABCDEFG.Substring(3, 1)
+            M4.Text = ModelOLD.Text.Substring(0, 1)
+            M3.Text = ModelOLD.Text.Substring(1, 1)
+            M2.Text = ModelOLD.Text.Substring(2, 1)
+            M1.Text = ModelOLD.Text.Substring(3, 1)
         End If
         If Label1.Text = "5" Then
             M8.Text = "0"
             M7.Text = "0"
             M6.Text = "0"
-            M5.Text = ABCDEFG.Substring(0, 1)
-            M4.Text = ABCDEFG.Substring(1, 1)
-            M3.Text = ABCDEFG.Substring(2, 1)
-            M2.Text = ABCDEFG.Substring(3, 1)
-            M1.Text = ABCDEFG.Substring(4, 1)
+            M5.Text = ModelOLD.Text.Substring(0, 1)
+            M4.Text = ModelOLD.Text.Substring(1, 1)
+            M3.Text = ModelOLD.Text.Substring(2, 1)
+            M2.Text = ModelOLD.Text.Substring(3, 1)
+            M1.Text = ModelOLD.Text.Substring(4, 1)
         End If
         If Label1.Text = "6" Then
             M8.Text = "0"
             M7.Text = "0"
-            M6.Text = ABCDEFG.Substring(0, 1)
-            M5.Text = ABCDEFG.Substring(1, 1)
-            M4.Text = ABCDEFG.Substring(2, 1)
-            M3.Text = ABCDEFG.Substring(3, 1)
-            M2.Text = ABCDEFG.Substring(4, 1)
-            M1.Text = ABCDEFG.Substring(5, 1)
+            M6.Text = ModelOLD.Text.Substring(0, 1)
+            M5.Text = ModelOLD.Text.Substring(1, 1)
+            M4.Text = ModelOLD.Text.Substring(2, 1)
+            M3.Text = ModelOLD.Text.Substring(3, 1)
+            M2.Text = ModelOLD.Text.Substring(4, 1)
+            M1.Text = ModelOLD.Text.Substring(5, 1)
         End If
         If Label1.Text = "7" Then
             M8.Text = "0"
-            M7.Text = ABCDEFG.Substring(0, 1)
-            M6.Text = ABCDEFG.Substring(1, 1)
-            M5.Text = ABCDEFG.Substring(2, 1)
-            M4.Text = ABCDEFG.Substring(3, 1)
-            M3.Text = ABCDEFG.Substring(4, 1)
-            M2.Text = ABCDEFG.Substring(5, 1)
-            M1.Text = ABCDEFG.Substring(6, 1)
+            M7.Text = ModelOLD.Text.Substring(0, 1)
+            M6.Text = ModelOLD.Text.Substring(1, 1)
+            M5.Text = ModelOLD.Text.Substring(2, 1)
+            M4.Text = ModelOLD.Text.Substring(3, 1)
+            M3.Text = ModelOLD.Text.Substring(4, 1)
+            M2.Text = ModelOLD.Text.Substring(5, 1)
+            M1.Text = ModelOLD.Text.Substring(6, 1)
         End If
         ' A full eight-digit value maps character by character: the first character goes to M8 and
         ' the last to M1.
         If Label1.Text = "8" Then
-            M8.Text = ABCDEFG.Substring(0, 1)
-            M7.Text = ABCDEFG.Substring(1, 1)
-            M6.Text = ABCDEFG.Substring(2, 1)
-            M5.Text = ABCDEFG.Substring(3, 1)
-            M4.Text = ABCDEFG.Substring(4, 1)
-            M3.Text = ABCDEFG.Substring(5, 1)
-            M2.Text = ABCDEFG.Substring(6, 1)
-            M1.Text = ABCDEFG.Substring(7, 1)
+            M8.Text = ModelOLD.Text.Substring(0, 1)
+            M7.Text = ModelOLD.Text.Substring(1, 1)
+            M6.Text = ModelOLD.Text.Substring(2, 1)
+            M5.Text = ModelOLD.Text.Substring(3, 1)
+            M4.Text = ModelOLD.Text.Substring(4, 1)
+            M3.Text = ModelOLD.Text.Substring(5, 1)
+            M2.Text = ModelOLD.Text.Substring(6, 1)
+            M1.Text = ModelOLD.Text.Substring(7, 1)
         End If
         '' 1
         If A = "1" Then

@@ -680,8 +680,6 @@ Public Class FormEditorHand
         ' phase is still picked up.
         ModelOLD.Text = Handling.TextBox35.Text
         Dim mod1, mod2, mod3, mod4, mod5, mod6, mod7, mod8 As String
-        Dim Uncompile As String
-        Uncompile = ModelOLD.Text
         ' The M boxes are captured before this tick overwrites them, so the checkboxes below
         ' follow the digits from the previous tick. The boxes lag the source by one tick, and the
         ' first tick sets no checkbox because M1..M8 start empty.
@@ -707,7 +705,7 @@ Public Class FormEditorHand
             M4.Text = "0"
             M3.Text = "0"
             M2.Text = "0"
-            M1.Text = Uncompile.Substring(0, 1)
+            M1.Text = ModelOLD.Text.Substring(0, 1)
         End If
         If Label1.Text = "2" Then
             M8.Text = "0"
@@ -716,8 +714,8 @@ Public Class FormEditorHand
             M5.Text = "0"
             M4.Text = "0"
             M3.Text = "0"
-            M2.Text = Uncompile.Substring(0, 1)
-            M1.Text = Uncompile.Substring(1, 1)
+            M2.Text = ModelOLD.Text.Substring(0, 1)
+            M1.Text = ModelOLD.Text.Substring(1, 1)
         End If
         If Label1.Text = "3" Then
             M8.Text = "0"
@@ -725,61 +723,61 @@ Public Class FormEditorHand
             M6.Text = "0"
             M5.Text = "0"
             M4.Text = "0"
-            M3.Text = Uncompile.Substring(0, 1)
-            M2.Text = Uncompile.Substring(1, 1)
-            M1.Text = Uncompile.Substring(2, 1)
+            M3.Text = ModelOLD.Text.Substring(0, 1)
+            M2.Text = ModelOLD.Text.Substring(1, 1)
+            M1.Text = ModelOLD.Text.Substring(2, 1)
         End If
         If Label1.Text = "4" Then
             M8.Text = "0"
             M7.Text = "0"
             M6.Text = "0"
             M5.Text = "0"
-            M4.Text = Uncompile.Substring(0, 1)
-            M3.Text = Uncompile.Substring(1, 1)
-            M2.Text = Uncompile.Substring(2, 1)
-            M1.Text = Uncompile.Substring(3, 1)
+            M4.Text = ModelOLD.Text.Substring(0, 1)
+            M3.Text = ModelOLD.Text.Substring(1, 1)
+            M2.Text = ModelOLD.Text.Substring(2, 1)
+            M1.Text = ModelOLD.Text.Substring(3, 1)
         End If
         If Label1.Text = "5" Then
             M8.Text = "0"
             M7.Text = "0"
             M6.Text = "0"
-            M5.Text = Uncompile.Substring(0, 1)
-            M4.Text = Uncompile.Substring(1, 1)
-            M3.Text = Uncompile.Substring(2, 1)
-            M2.Text = Uncompile.Substring(3, 1)
-            M1.Text = Uncompile.Substring(4, 1)
+            M5.Text = ModelOLD.Text.Substring(0, 1)
+            M4.Text = ModelOLD.Text.Substring(1, 1)
+            M3.Text = ModelOLD.Text.Substring(2, 1)
+            M2.Text = ModelOLD.Text.Substring(3, 1)
+            M1.Text = ModelOLD.Text.Substring(4, 1)
         End If
         If Label1.Text = "6" Then
             M8.Text = "0"
             M7.Text = "0"
-            M6.Text = Uncompile.Substring(0, 1)
-            M5.Text = Uncompile.Substring(1, 1)
-            M4.Text = Uncompile.Substring(2, 1)
-            M3.Text = Uncompile.Substring(3, 1)
-            M2.Text = Uncompile.Substring(4, 1)
-            M1.Text = Uncompile.Substring(5, 1)
+            M6.Text = ModelOLD.Text.Substring(0, 1)
+            M5.Text = ModelOLD.Text.Substring(1, 1)
+            M4.Text = ModelOLD.Text.Substring(2, 1)
+            M3.Text = ModelOLD.Text.Substring(3, 1)
+            M2.Text = ModelOLD.Text.Substring(4, 1)
+            M1.Text = ModelOLD.Text.Substring(5, 1)
         End If
         If Label1.Text = "7" Then
             M8.Text = "0"
-            M7.Text = Uncompile.Substring(0, 1)
-            M6.Text = Uncompile.Substring(1, 1)
-            M5.Text = Uncompile.Substring(2, 1)
-            M4.Text = Uncompile.Substring(3, 1)
-            M3.Text = Uncompile.Substring(4, 1)
-            M2.Text = Uncompile.Substring(5, 1)
-            M1.Text = Uncompile.Substring(6, 1)
+            M7.Text = ModelOLD.Text.Substring(0, 1)
+            M6.Text = ModelOLD.Text.Substring(1, 1)
+            M5.Text = ModelOLD.Text.Substring(2, 1)
+            M4.Text = ModelOLD.Text.Substring(3, 1)
+            M3.Text = ModelOLD.Text.Substring(4, 1)
+            M2.Text = ModelOLD.Text.Substring(5, 1)
+            M1.Text = ModelOLD.Text.Substring(6, 1)
         End If
         ' Full length: the first character goes to M8 and the last to M1, the reverse of how
         ' ModelAll joins them, so the order round-trips.
         If Label1.Text = "8" Then
-            M8.Text = Uncompile.Substring(0, 1)
-            M7.Text = Uncompile.Substring(1, 1)
-            M6.Text = Uncompile.Substring(2, 1)
-            M5.Text = Uncompile.Substring(3, 1)
-            M4.Text = Uncompile.Substring(4, 1)
-            M3.Text = Uncompile.Substring(5, 1)
-            M2.Text = Uncompile.Substring(6, 1)
-            M1.Text = Uncompile.Substring(7, 1)
+            M8.Text = ModelOLD.Text.Substring(0, 1)
+            M7.Text = ModelOLD.Text.Substring(1, 1)
+            M6.Text = ModelOLD.Text.Substring(2, 1)
+            M5.Text = ModelOLD.Text.Substring(3, 1)
+            M4.Text = ModelOLD.Text.Substring(4, 1)
+            M3.Text = ModelOLD.Text.Substring(5, 1)
+            M2.Text = ModelOLD.Text.Substring(6, 1)
+            M1.Text = ModelOLD.Text.Substring(7, 1)
         End If
         ' Each digit sets all four boxes of its row, so no tick from an earlier value survives.
         ' Matching is exact and uppercase: lowercase a to f, or any character that is not a hex
